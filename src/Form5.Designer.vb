@@ -66,7 +66,7 @@ Partial Class Form5
         'DataGrid1
         '
         Me.DataGrid1.DataMember = ""
-        Me.DataGrid1.DataSource = Me.DataSet11.Användare
+        Me.DataGrid1.DataSource = Me.DataSet11.Anv
         Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGrid1.Name = "DataGrid1"
         Me.DataGrid1.PreferredColumnWidth = 110
@@ -85,6 +85,7 @@ Partial Class Form5
         Me.OleDbDataAdapter1.InsertCommand = Me.OleDbInsertCommand1
         Me.OleDbDataAdapter1.SelectCommand = Me.OleDbSelectCommand1
         Me.OleDbDataAdapter1.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Anv", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("Anv", "Anv"), New System.Data.Common.DataColumnMapping("Lösen", "Lösen"), New System.Data.Common.DataColumnMapping("ID", "ID")})})
+        Me.OleDbDataAdapter1.UpdateCommand = Me.OleDbUpdateCommand2
         '
         'OleDbDeleteCommand1
         '

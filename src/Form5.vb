@@ -17,7 +17,7 @@ Public Class Form5
 #Region "Sök"
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         OleDbDataAdapter2.SelectCommand.Parameters("Anv").Value = TextBox1.Text
-        OleDbDataAdapter2.SelectCommand.Parameters("lösen").Value = TextBox1.Text
+        OleDbDataAdapter2.SelectCommand.Parameters("lösen").Value = "%"
         DataSet11.Clear()
         OleDbDataAdapter2.Fill(DataSet11)
 
