@@ -30,8 +30,6 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ReportClass
-        Inherits System.ComponentModel.Component
-
         Public ReadOnly Property PrintOptions As New PrintOptions
         Friend DataSource As Object
 
