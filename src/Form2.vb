@@ -15,8 +15,7 @@ Public Class Form2
         OleDbDataAdapter1.SelectCommand.Parameters("anv").Value = TextBox1.Text
         OleDbDataAdapter1.SelectCommand.Parameters("lösen").Value = TextBox2.Text
         DataSet11.Clear()
-        Dim Xtemp As Integer = OleDbDataAdapter1.Fill(DataSet11)
-        If Xtemp <> 0 Then
+        If OleDbDataAdapter1.Fill(DataSet11) <> 0 Then
             Dim frm3 As Form1
             frm3 = New Form1
             frm3.Show()
