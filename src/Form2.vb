@@ -16,10 +16,10 @@ Public Class Form2
         OleDbDataAdapter1.SelectCommand.Parameters("lösen").Value = TextBox2.Text
         DataSet11.Clear()
         If OleDbDataAdapter1.Fill(DataSet11) <> 0 Then
-            Dim frm3 As Form1
-            frm3 = New Form1
-            frm3.Show()
-            frm3 = Nothing
+            Dim frm1 As Form1
+            frm1 = New Form1
+            frm1.Show()
+            frm1 = Nothing
             OleDbConnection1.Close()
         Else
             System.Windows.Forms.MessageBox.Show("Felaktig användare eller lösen")
